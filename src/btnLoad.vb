@@ -1,0 +1,3 @@
+Public Class btnLoad
+
+End Class
