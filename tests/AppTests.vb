@@ -5,7 +5,7 @@ Imports Xunit
 Public Class AppTests
 
     <Fact>
-    Public Sub StartShowsBtnLoadAndClosingItEndsTheRun()
+    Public Sub StartShowsTheMainFormAndClosingItEndsTheRun()
         Dim shown As Form = Nothing
         Dim closeMainForm As EventHandler =
             Sub(sender, e)
@@ -20,7 +20,7 @@ Public Class AppTests
         Finally
             RemoveHandler Application.Idle, closeMainForm
         End Try
-        Assert.IsType(Of btnLoad)(shown)
+        Assert.IsType(Of MainForm)(shown)
         Assert.True(shown.IsDisposed)
     End Sub
 

@@ -1,3 +1,0 @@
-Public Class btnLoad
-
-End Class
